@@ -70,6 +70,8 @@ Public Class Scratch
         Me.KeyPreview = True
         Me.ToolStripMenuItem4.Tag = 50
         Me.ToolStripMenuItem5.Tag = 100
+        ' The form's autoscale resizes the panes after the last SizeChanged, so they are split again here.
+        Call AdjustPanes()
     End Sub
 
     Private Sub Form1_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
