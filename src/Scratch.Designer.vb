@@ -53,8 +53,8 @@ Partial Class Scratch
     Me.ヘルプHToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.ScratchヘルプHToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.ScratchについてSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-    Me.RPane = New Scratch.HogePane()
-    Me.LPane = New Scratch.HogePane()
+    Me.RPane = New Scratch.CanvasPane()
+    Me.LPane = New Scratch.CanvasPane()
     Me.MenuStrip1.SuspendLayout()
     Me.SuspendLayout()
     '
@@ -308,11 +308,11 @@ Partial Class Scratch
     Friend WithEvents 分割ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 左右ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 上下ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LPane As Scratch.HogePane
+    Friend WithEvents LPane As Scratch.CanvasPane
     Friend WithEvents フリップFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 左右HToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 上下VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RPane As Scratch.HogePane
+    Friend WithEvents RPane As Scratch.CanvasPane
     Friend WithEvents クリップボードへコピーCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents クリップボードからコピーIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

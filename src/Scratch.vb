@@ -223,7 +223,7 @@ Public Class Scratch
      End Sub
 
 
-    Public Class HogePane
+    Public Class CanvasPane
         Inherits Panel
 
         Public Sub New()
@@ -233,7 +233,7 @@ Public Class Scratch
             Call SetStyle(ControlStyles.UserPaint, True)
         End Sub
 
-        Private Sub HogePane_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
+        Private Sub CanvasPane_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
 
             ' Bitmap cannot be created with a zero width or height, and minimizing gives zero
             ' size.
