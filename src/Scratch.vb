@@ -6,7 +6,7 @@ Public Class Scratch
     Dim m_currentColor As ToolStripMenuItem
     Dim m_lx As Integer = 0
     Dim m_ly As Integer = 0
-    Dim m_drugCanvas As Boolean = False
+    Dim m_dragCanvas As Boolean = False
     Dim m_drawAxis As Boolean = True
 
     Private Sub SetupPens()
@@ -56,11 +56,11 @@ Public Class Scratch
     End Sub
   
     Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        m_drugCanvas = False
+        m_dragCanvas = False
     End Sub
 
     Private Sub Form1_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
-        m_drugCanvas = False
+        m_dragCanvas = False
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
