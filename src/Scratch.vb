@@ -210,7 +210,7 @@ Public Class Scratch
         End If
       End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem4.Click, ToolStripMenuItem5.Click
+    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem4.Click, ToolStripMenuItem5.Click
         ' A Tag of 50 gives Opacity 0.5 and a Tag of 100 gives 1.0.
         Me.Opacity = CDbl(CType(sender, ToolStripMenuItem).Tag / 100)
     End Sub
