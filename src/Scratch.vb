@@ -262,7 +262,7 @@ Public Class Scratch
 
 
     Private Sub ScratchヘルプHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ScratchヘルプHToolStripMenuItem.Click
-        Dim p As Process = Process.Start("notepad", My.Resources.help)
+        Process.Start("notepad", My.Resources.help)
     End Sub
 
     Private Sub ScratchについてSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ScratchについてSToolStripMenuItem.Click
